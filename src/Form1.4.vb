@@ -718,4 +718,9 @@ L100: ' From here end of first routine !!!
         Return
     End Sub
 
+    ' The current date and time as text, for the data file's "Date :" line and the logbook.
+    Private Function date_time() As String
+        Return CStr(Now)
+    End Function
+
 End Class

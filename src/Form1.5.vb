@@ -284,17 +284,17 @@ Partial Public Class Form1
     Private Sub HardwareResetToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Busy-waits about one second against Timer. DoEvents runs only after the wait, so the
         ' window does not repaint during it.
-        Start = Timer
+        Start = DateAndTime.Timer
         Finish = Start + 1
-        Do While Timer < Finish
+        Do While DateAndTime.Timer < Finish
         Loop
         Application.DoEvents()
         ' Overwrites the angle file that Form1_Load reads into ReferenceAngle, so the restored
         ' angle applies after restart.
         My.Computer.FileSystem.CopyFile("c:\windows\temp\def.dat", "c:\xrd\xrd_angle.dat", True)
-        Start = Timer
+        Start = DateAndTime.Timer
         Finish = Start + 1
-        Do While Timer < Finish
+        Do While DateAndTime.Timer < Finish
         Loop
         Application.DoEvents()
         MsgBox("Changes have been reverted successfully.", MsgBoxStyle.Critical, Title)
@@ -426,16 +426,16 @@ Partial Public Class Form1
             ' 50 passes of two 0.05 s waits make about five seconds of the text blinking between
             ' dark blue and yellow before the form closes.
             For count As Integer = 1 To 50
-                gaugaup1 = Timer
+                gaugaup1 = DateAndTime.Timer
                 fincount1 = gaugaup1 + 0.05
-                Do While Timer < fincount1
+                Do While DateAndTime.Timer < fincount1
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.DarkBlue
                 Caution1.Text = "Shutting down, Please wait !!! "
-                gaugaup1 = Timer
+                gaugaup1 = DateAndTime.Timer
                 fincount1 = gaugaup1 + 0.05
-                Do While Timer < fincount1
+                Do While DateAndTime.Timer < fincount1
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.Yellow
@@ -461,16 +461,16 @@ Partial Public Class Form1
             Dim gaugaup As Object
             Dim fincount As Object
             For count As Integer = 1 To 50
-                gaugaup = Timer
+                gaugaup = DateAndTime.Timer
                 fincount = gaugaup + 0.05
-                Do While Timer < fincount
+                Do While DateAndTime.Timer < fincount
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.DarkBlue
                 Caution1.Text = "Shutting down, Please wait !!! "
-                gaugaup = Timer
+                gaugaup = DateAndTime.Timer
                 fincount = gaugaup + 0.05
-                Do While Timer < fincount
+                Do While DateAndTime.Timer < fincount
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.Yellow
