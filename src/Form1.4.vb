@@ -6,9 +6,9 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Manual mode goes straight to acquisition at L12. Angle Setting, DATOM and Automatic first
-    ''' slew the goniometer, and only Automatic then continues to acquisition. The jumps to L100
-    ''' reset the controls and rewrite the saved angle.
+    ''' Manual mode goes to acquisition at L12 once it stands at the start angle. Angle Setting,
+    ''' DATOM and Automatic first slew the goniometer, and only Automatic then continues to
+    ''' acquisition. The jumps to L100 reset the controls and rewrite the saved angle.
     ''' </summary>
     Private Sub startProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startProgram.Click
         Dim dir As Integer  ' Direction +1 or -1
@@ -55,10 +55,9 @@ Partial Public Class Form1
         MyString = 0
         Style = vbYesNo + vbCritical + vbDefaultButton2 ' Define buttons.
 
-        ' Only Manual jumps ahead. The empty branches let the other three modes run the checks
-        ' below, and the prompt appears only when no mode is checked.
+        ' The empty branches let the four modes run the checks below, and the prompt appears
+        ' only when no mode is checked.
         If Measurement_ManualDataAcquisition.CheckState = CheckState.Checked Then
-            GoTo L12
         ElseIf Measurement_AngleSetting.CheckState = CheckState.Checked Then
         ElseIf Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then
         ElseIf Measurement_DATOM.CheckState = CheckState.Checked Then
@@ -109,6 +108,7 @@ Partial Public Class Form1
                 Exit Sub
             End If
             Me.Caution1.Text = "Selected Mode:   Manual Data Acquisition"
+            GoTo L12
         End If
 
         If Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then

@@ -183,6 +183,7 @@ Partial Public Class Form1
         yrScale(11) = YR11
     End Sub
     Private Sub ContactUs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactUs.Click
+        MsgBox("Contact at sales@labvendor.example for more information.", , Title)
     End Sub
     Private Sub Measurement_AngleSetting_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Measurement_AngleSetting.Click
         Measurement_DATOM.Checked = False
@@ -278,10 +279,10 @@ Partial Public Class Form1
     Private Sub ChangePassword_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChangePassword.Click
         LoginForm2.Visible = True
     End Sub
-    Private Sub ResetShutter_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetShutter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetShutter.Click
         Form2.Visible = True
     End Sub
-    Private Sub HardwareResetToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HardwareResetToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HardwareResetToolStripMenuItem.Click
         ' Busy-waits about one second against Timer. DoEvents runs only after the wait, so the
         ' window does not repaint during it.
         Start = DateAndTime.Timer
@@ -378,7 +379,7 @@ Partial Public Class Form1
     Private Sub inputLabel9_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
     End Sub
 
-    Private Sub LTitle1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LTitle1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LTitle1.DoubleClick
         Title1.BringToFront()
     End Sub
 

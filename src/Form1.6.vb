@@ -26,8 +26,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Tools_Logbook_Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tools_Logbook_Print.Click
-        ' Opens the log with whatever program Windows associates with the .dat extension.
-        System.Diagnostics.Process.Start("C:\Users\Public\logbook\logfile.dat")
+        ' Hands the log to the desktop's opener, xdg-open, with the path as written. Mono's
+        ' Process.Start of a data file fails before it reaches the opener.
+        System.Diagnostics.Process.Start("xdg-open", """C:\Users\Public\logbook\logfile.dat""")
 
 
     End Sub
