@@ -74,6 +74,14 @@ Public Module Session
         Return main
     End Function
 
+    ' Logs in at Tools > Alignment, the service login.
+    Public Sub ServiceLogIn(ByVal main As Form1, Optional ByVal password As String = "<password-1>")
+        main.AlignmentToolStripMenuItem.PerformClick()
+        MyProject.Forms.LoginForm3.UsernameTextBox.Text = "operator"
+        MyProject.Forms.LoginForm3.PasswordTextBox.Text = password
+        MyProject.Forms.LoginForm3.OK.PerformClick()
+    End Sub
+
     ' A user's click, double-click or key on a control.
     Public Sub Click(ByVal target As Control, Optional ByVal handler As String = "OnClick")
         GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
