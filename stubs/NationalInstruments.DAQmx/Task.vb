@@ -19,18 +19,19 @@ Public Class Task
     Private Const DetectorRate As Double = 500
 
     Private ReadOnly clock As New Stopwatch()
-    Private initialCount As Integer
+    Friend InitialCount As Integer
     Friend PortChannel As String
-    Friend CounterChannel As String
 
-    Public ReadOnly Stream As New TaskStream(Me)
-    Public ReadOnly DOChannels As New DOChannelCollection(Me)
-    Public ReadOnly CIChannels As New CIChannelCollection(Me)
+    ' The task's channels, digital output and counter input alike.
+    Public ReadOnly DOChannels As New TaskChannels(Me)
+    Public ReadOnly CIChannels As TaskChannels = DOChannels
 
-    Friend Sub SetCounter(ByVal counter As String, ByVal count As Integer)
-        CounterChannel = counter
-        initialCount = count
-    End Sub
+    ' Writers and readers are bound to the task itself.
+    Public ReadOnly Property Stream() As Task
+        Get
+            Return Me
+        End Get
+    End Property
 
     ' A start counts anew from the initial count.
     Public Sub Start()
@@ -47,23 +48,13 @@ Public Class Task
 
     Friend ReadOnly Property Count() As UInt32
         Get
-            Return CUInt(initialCount + Math.Floor(clock.Elapsed.TotalSeconds * DetectorRate))
+            Return CUInt(InitialCount + Math.Floor(clock.Elapsed.TotalSeconds * DetectorRate))
         End Get
     End Property
 
 End Class
 
-Public Class TaskStream
-
-    Friend ReadOnly Owner As Task
-
-    Friend Sub New(ByVal owner As Task)
-        Me.Owner = owner
-    End Sub
-
-End Class
-
-Public Class DOChannelCollection
+Public Class TaskChannels
 
     Private ReadOnly owner As Task
 
@@ -75,46 +66,36 @@ Public Class DOChannelCollection
         owner.PortChannel = lines
     End Sub
 
-End Class
-
-Public Class CIChannelCollection
-
-    Private ReadOnly owner As Task
-
-    Friend Sub New(ByVal owner As Task)
-        Me.owner = owner
-    End Sub
-
     Public Sub CreateCountEdgesChannel(ByVal counter As String, ByVal nameToAssign As String, ByVal edge As CICountEdgesActiveEdge, ByVal initialCount As Integer, ByVal direction As CICountEdgesCountDirection)
-        owner.SetCounter(counter, initialCount)
+        owner.InitialCount = initialCount
     End Sub
 
 End Class
 
 Public Class DigitalSingleChannelWriter
 
-    Private ReadOnly stream As TaskStream
+    Private ReadOnly task As Task
 
-    Public Sub New(ByVal stream As TaskStream)
-        Me.stream = stream
+    Public Sub New(ByVal stream As Task)
+        task = stream
     End Sub
 
     Public Sub WriteSingleSamplePort(ByVal autoStart As Boolean, ByVal value As Integer)
-        Console.WriteLine(stream.Owner.PortChannel & " " & value)
+        Console.WriteLine(task.PortChannel & " " & value)
     End Sub
 
 End Class
 
 Public Class CounterReader
 
-    Private ReadOnly stream As TaskStream
+    Private ReadOnly task As Task
 
-    Public Sub New(ByVal stream As TaskStream)
-        Me.stream = stream
+    Public Sub New(ByVal stream As Task)
+        task = stream
     End Sub
 
     Public Function ReadSingleSampleUInt32() As UInt32
-        Return stream.Owner.Count
+        Return task.Count
     End Function
 
 End Class

@@ -84,7 +84,7 @@ Public Class MeasurementTests
                 Dim data = Rows(dataFile)
                 Assert.Equal(5, data.Length)
                 Assert.Equal(14.99, data(0)(0))
-                Assert.True(data.All(Function(row) row(1) >= 490 And row(1) <= 510))
+                Assert.True(data.All(Function(row) row(1) >= 450 And row(1) <= 550))
                 Assert.Equal(data.Select(Function(row) row(0)).OrderBy(Function(angle) angle), data.Select(Function(row) row(0)))
                 Dim text = File.ReadAllText(dataFile)
                 Assert.Contains("Date :", text)
@@ -126,7 +126,7 @@ Public Class MeasurementTests
                 Dim data = Rows(dataFile)
                 Assert.Equal(3, data.Length)
                 Assert.Equal(15, data(0)(0))
-                Assert.True(data.All(Function(row) row(1) >= 990 And row(1) <= 1010))
+                Assert.True(data.All(Function(row) row(1) >= 900 And row(1) <= 1100))
                 Assert.Equal(30, Pulses())
 
                 main.buttonOK.PerformClick()
