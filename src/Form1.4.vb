@@ -87,14 +87,14 @@ Partial Public Class Form1
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
             ' These Exit Sub calls come before startProgram is disabled, so no controls need
             ' restoring.
-            If Angle_range = 0 Then Exit Sub
+            If Angle_range = 0 Then myDigitalTask.Dispose() : Exit Sub
             Me.Caution1.Text = "Selected Mode:   Angle Setting " + vbCrLf + "Angle setting is in progress, Please wait !!! "
         End If
 
         If Measurement_DATOM.CheckState = CheckState.Checked Then
             SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * angle_n327, 3)
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
-            If Angle_range = 0 Then Exit Sub
+            If Angle_range = 0 Then myDigitalTask.Dispose() : Exit Sub
             Me.Caution1.Text = "Selected Mode:   DATOM " + vbCrLf + "DATOM is in progress, Please wait !!! "
         End If
 
@@ -105,6 +105,7 @@ Partial Public Class Form1
             ' requires it not to be, so the two modes never overlap.
             If Angle_range > 0 Then
                 MsgBox("Please select Automatic Data Acquisition from Measurement menu", MsgBoxStyle.OkOnly, Title)
+                myDigitalTask.Dispose()
                 Exit Sub
             End If
             Me.Caution1.Text = "Selected Mode:   Manual Data Acquisition"
@@ -116,6 +117,7 @@ Partial Public Class Form1
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
             If Angle_range = 0 Then
                 MsgBox("Please select Manual Data Acquisition from Measurement menu", MsgBoxStyle.OkOnly, Title)
+                myDigitalTask.Dispose()
                 Exit Sub
             End If
 
@@ -126,6 +128,7 @@ Partial Public Class Form1
         Msg4 = "Please turn on power supply located on the rear panel of XRD if not done? Serious alignment error may occur if not followed. "  ' Define message.
         msg2 = MsgBox(Msg4, Style4, Title)
         If msg2 = vbNo Then
+            myDigitalTask.Dispose()
             Exit Sub
         End If
         startProgram.Enabled = False
@@ -137,20 +140,20 @@ Partial Public Class Form1
 
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
                 myDigitalDataWriter.WriteSingleSamplePort(True, pincode7)
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
                 myDigitalDataWriter.WriteSingleSamplePort(True, pincode3)
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
                 myDigitalDataWriter.WriteSingleSamplePort(True, 0)
@@ -158,7 +161,7 @@ Partial Public Class Form1
 
                 Start = Timer ' Set start time.
                 Finish = Start + 5 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
@@ -213,27 +216,27 @@ Partial Public Class Form1
                 SlewRange = SlewRange * -1
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
                 myDigitalDataWriter.WriteSingleSamplePort(True, pincode8)
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
                 myDigitalDataWriter.WriteSingleSamplePort(True, pincode4)
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
                 myDigitalDataWriter.WriteSingleSamplePort(True, 0)
 
                 Start = Timer ' Set start time.
                 Finish = Start + 5 ' Set end time.
-                Do While Timer < Finish ' Loop while caution
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
@@ -274,7 +277,7 @@ Partial Public Class Form1
 
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
@@ -282,13 +285,13 @@ Partial Public Class Form1
                 myDigitalDataWriter.WriteSingleSamplePort(True, pincode7)
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
                 myDigitalDataWriter.WriteSingleSamplePort(True, pincode3)
                 Start = Timer ' Set start time.
                 Finish = Start + 1 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
                 myDigitalDataWriter.WriteSingleSamplePort(True, 0)
@@ -296,15 +299,15 @@ Partial Public Class Form1
 
                 Start = Timer ' Set start time.
                 Finish = Start + 5 ' Set end time.
-                Do While Timer < Finish ' Loop while caution.
+                Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
-                ' The display restarts one unit below the target text and advances 200 * op8 over
-                ' the next 100 iterations.
-                If Measurement_AngleSetting.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox2.Text) - 1)
-                If Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 1)
-                If Measurement_DATOM.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 1)
+                ' The display restarts 200 pulses (200 * op8) below the target text and advances
+                ' 200 * op8 over the next 100 iterations.
+                If Measurement_AngleSetting.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox2.Text) - 200 * op8)
+                If Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 200 * op8)
+                If Measurement_DATOM.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 200 * op8)
 
                 For kk = 1 To 100
                     If EmergencyStop = True Then Exit For
@@ -344,7 +347,7 @@ Partial Public Class Form1
 
         Start = Timer ' Set start time.
         Finish = Start + 1 ' Set end time.
-        Do While Timer < Finish ' Loop while caution.
+        Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
         Loop
         Application.DoEvents() ' Yield to other processes.
 
@@ -417,8 +420,8 @@ L12:
             inputBox1.Text = outputBox1.Text
         End If
 
-        ' Choosing a file creates or empties it at once. Cancel leaves before the menu is
-        ' disabled.
+        ' Choosing a file creates or empties it at once. Cancel ends the run at L100, which
+        ' restores the controls.
         If data_file = "" Then
             SaveFileDialog1.DefaultExt = "dat"
             SaveFileDialog1.Filter = "Data Files|*.dat|Text Files|*.txt|Rich Text Files|*.rtf|XRD Files|*.xrd"
@@ -429,7 +432,7 @@ L12:
                 data_file = DataFileName
                 FileClose(2)
             Else
-                Exit Sub
+                GoTo L100
             End If
         End If
         MenuStrip1.Enabled = False
@@ -467,20 +470,20 @@ L12:
         Next i
         Start = Timer ' Set start time.
         Finish = Start + 1 ' Set end time.
-        Do While Timer < Finish ' Loop while caution.
+        Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
         Loop
         Application.DoEvents() ' Yield to other processes.
 
         myDigitalDataWriter.WriteSingleSamplePort(True, pincode7)
         Start = Timer ' Set start time.
         Finish = Start + 1 ' Set end time.
-        Do While Timer < Finish ' Loop while caution.
+        Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
         Loop
         Application.DoEvents() ' Yield to other processes.
         myDigitalDataWriter.WriteSingleSamplePort(True, pincode3)
         Start = Timer ' Set start time.
         Finish = Start + 1 ' Set end time.
-        Do While Timer < Finish ' Loop while caution.
+        Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
         Loop
         Application.DoEvents() ' Yield to other processes.
         myDigitalDataWriter.WriteSingleSamplePort(True, 0)
@@ -488,7 +491,7 @@ L12:
 
         Start = Timer ' Set start time.
         Finish = Start + 5 ' Set end time.
-        Do While Timer < Finish ' Loop while caution.
+        Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
         Loop
         Application.DoEvents() ' Yield to other processes.
 
@@ -533,7 +536,7 @@ L12:
 
             Start = Timer ' Set start time.
             Finish = Start + MyTime ' Set end time.
-            Do While Timer < Finish ' Loop while caution.
+            Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
             Loop
             Application.DoEvents() ' Yield to other processes.
 
@@ -549,16 +552,14 @@ L12:
 
             Start = Timer ' Set start time.
             Finish = Start + MyTime ' Set end time.
-            Do While Timer < Finish ' Loop while caution.
+            Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
             Loop
             Application.DoEvents() ' Yield to other processes.
 
-            ' Bragg's law, d = λ / (2 sin θ), with inputBox6 as λ and half the angle as θ.
-            ' Math.Sin takes radians, so radian must hold degrees per radian. Example: λ = 1.5406
-            ' at 30 degrees gives 2.9762.
-            outputBox2.Text = CStr(Math.Round(CDbl(inputBox6.Text) / 2 / Math.Sin((StartAngle + StepSize * kk) / 2 / radian), 4))
-            ArrayData(kk) = myReading
-            ArrayData(0) = myReading
+            ' Bragg's law, d = λ / (2 sin θ), with inputBox6 as λ and half the angle, in degrees
+            ' by angle_n360, as θ. Math.Sin takes radians, so radian must hold degrees per radian.
+            ' Example: λ = 1.5406 at 30 degrees gives 2.9762.
+            outputBox2.Text = CStr(Math.Round(CDbl(inputBox6.Text) / 2 / Math.Sin((StartAngle + StepSize * kk) * angle_n360 / 2 / radian), 4))
 
 
             ' Integral mode stores the raw count, and other modes store counts per second. The
@@ -568,6 +569,8 @@ L12:
             Else
                 myReading = CUInt((myCICounterReader.ReadSingleSampleUInt32() / MyTime))
             End If
+            ArrayData(kk) = myReading
+            ArrayData(0) = myReading
             outputBox3.Text = Convert.ToString(myReading)
 
 
@@ -630,10 +633,12 @@ L21:
 
         Next kk
 L14:
+        g.Dispose()
+        pen1.Dispose()
 
         Start = Timer ' Set start time.
         Finish = Start + 2 ' Set end time.
-        Do While Timer < Finish ' Loop while caution.
+        Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
         Loop
         Application.DoEvents() ' Yield to other processes.
 
@@ -674,7 +679,7 @@ L14:
         For kk = 1 To 3
             Start = Timer ' Set start time.
             Finish = Start + 1 ' Set end time.
-            Do While Timer < Finish ' Loop while caution.
+            Do While (Timer - Start + 86400) Mod 86400 < Finish - Start ' Loop while caution.
             Loop
             Application.DoEvents() ' Yield to other processes.
             Beep()

@@ -27,7 +27,7 @@ Partial Public Class Form1
         hide_panel.Height = 822
         hide_panel.Width = 1584
         ' Degrees per radian, used as the divisor when the stored angle is passed to Math.Sin.
-        radian = 57.2967
+        radian = 180 / Math.PI
         ' Fields are read in this order: three Singles, two Integers, a Single, then two strings.
         ' The sixth field becomes lambda below.
         FileOpen(1, "c:\xrd\ipvx.dat", OpenMode.Input)
@@ -59,10 +59,10 @@ Partial Public Class Form1
         outputBox1a.Text = Math.Round(outputBox1.Text * angle_n360, 2)
         ' Half of the value shown in outputBox1a.
         OutPutBox11.Text = outputBox1a.Text / 2
-        ' Bragg's law, d = lambda / (2 sin theta). ReferenceAngle holds 2 theta in degrees and
-        ' radian converts degrees to radians. Example: lambda 1.5406 and 2 theta 30 give theta 15,
-        ' sin 0.2588, d about 2.9762.
-        outputBox2.Text = Math.Round((lambda / 2) / Math.Sin((ReferenceAngle / 2) / radian), 4)
+        ' Bragg's law, d = lambda / (2 sin theta). ReferenceAngle holds 2 theta in motor units,
+        ' angle_n360 turns it into degrees and radian converts degrees to radians. Example: lambda
+        ' 1.5406 and 2 theta 30 give theta 15, sin 0.2588, d about 2.9762.
+        outputBox2.Text = Math.Round((lambda / 2) / Math.Sin((ReferenceAngle * angle_n360 / 2) / radian), 4)
         Dim fs As Scripting.FileSystemObject
         Dim MyFile
         fs = CreateObject("Scripting.FileSystemObject")
@@ -85,7 +85,7 @@ Partial Public Class Form1
         fs1 = CreateObject("Scripting.FileSystemObject")
         ' Create is True, so a missing title file is created empty rather than failing the open.
         MyFile1 = fs1.OpenTextFile("c:\xrd\m_page_Hd.txt", 1, True)
-        Title1.Text = MyFile1.ReadLine
+        If MyFile1.AtEndOfStream Then Title1.Text = "" Else Title1.Text = MyFile1.ReadLine
         ' LTitle1 gets the text before the empty-title substitution, so it can stay blank while
         ' Title1 shows ".".
         LTitle1.Text = Title1.Text
@@ -287,7 +287,7 @@ Partial Public Class Form1
         ' window does not repaint during it.
         Start = DateAndTime.Timer
         Finish = Start + 1
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
         ' Overwrites the angle file that Form1_Load reads into ReferenceAngle, so the restored
@@ -295,7 +295,7 @@ Partial Public Class Form1
         My.Computer.FileSystem.CopyFile("c:\windows\temp\def.dat", "c:\xrd\xrd_angle.dat", True)
         Start = DateAndTime.Timer
         Finish = Start + 1
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
         MsgBox("Changes have been reverted successfully.", MsgBoxStyle.Critical, Title)
@@ -355,6 +355,9 @@ Partial Public Class Form1
         ' Draws the text top to bottom, starting 2 points from the corner.
         StrFormat.FormatFlags = StringFormatFlags.DirectionVertical
         e.Graphics.DrawString(lbl_text, newFont, sb, ptFont, StrFormat)
+        newFont.Dispose()
+        sb.Dispose()
+        StrFormat.Dispose()
 
     End Sub
     Private Sub buttonOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles buttonOK.Click
@@ -405,8 +408,8 @@ Partial Public Class Form1
         LoginForm3.TopMost = True
     End Sub
     Sub Shudown1_Sub()
-        ' The DAQmx task and channel on Dev1/port0 are created before the question. They are
-        ' disposed only on the Yes branch.
+        ' The DAQmx task and channel on Dev1/port0 are created before the question, and disposed
+        ' whichever the answer.
         Dim MyTask As New NationalInstruments.DAQmx.Task()
         Dim MyWriter As New DAQmx.DigitalSingleChannelWriter(MyTask.Stream)
         MyTask.DOChannels.CreateChannel("Dev1/port0", "port0", ChannelLineGrouping.OneChannelForAllLines)
@@ -429,20 +432,22 @@ Partial Public Class Form1
             For count As Integer = 1 To 50
                 gaugaup1 = DateAndTime.Timer
                 fincount1 = gaugaup1 + 0.05
-                Do While DateAndTime.Timer < fincount1
+                Do While (DateAndTime.Timer - gaugaup1 + 86400) Mod 86400 < fincount1 - gaugaup1
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.DarkBlue
                 Caution1.Text = "Shutting down, Please wait !!! "
                 gaugaup1 = DateAndTime.Timer
                 fincount1 = gaugaup1 + 0.05
-                Do While DateAndTime.Timer < fincount1
+                Do While (DateAndTime.Timer - gaugaup1 + 86400) Mod 86400 < fincount1 - gaugaup1
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.Yellow
                 Caution1.Text = "Shutting down, Please wait !!! "
             Next count
             Me.Dispose()
+        Else
+            MyTask.Dispose()
         End If
     End Sub
     Sub Shudown2_Sub()
@@ -464,14 +469,14 @@ Partial Public Class Form1
             For count As Integer = 1 To 50
                 gaugaup = DateAndTime.Timer
                 fincount = gaugaup + 0.05
-                Do While DateAndTime.Timer < fincount
+                Do While (DateAndTime.Timer - gaugaup + 86400) Mod 86400 < fincount - gaugaup
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.DarkBlue
                 Caution1.Text = "Shutting down, Please wait !!! "
                 gaugaup = DateAndTime.Timer
                 fincount = gaugaup + 0.05
-                Do While DateAndTime.Timer < fincount
+                Do While (DateAndTime.Timer - gaugaup + 86400) Mod 86400 < fincount - gaugaup
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.Yellow

@@ -6,6 +6,7 @@ Partial Class Form2
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            If disposing Then digitalWriteTask.Dispose()
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

@@ -24,10 +24,10 @@ Public Class Form2
     Private Sub OpenShutter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenShutter.Click
 
         ' Each step polls Timer for about one second before the next port write, which spaces the
-        ' outputs apart.
+        ' outputs apart. Timer restarts at midnight, so the time since Start is taken modulo a day.
         Start = DateAndTime.Timer
         Finish = Start + 1.0
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
         ' pincode3 is written as the whole port value, then 0 about a second later, so the open
@@ -38,7 +38,7 @@ Public Class Form2
 
         Start = DateAndTime.Timer
         Finish = Start + 1.0
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
         writer.WriteSingleSamplePort(True, 0)
@@ -47,7 +47,7 @@ Public Class Form2
 
         Start = DateAndTime.Timer
         Finish = Start + 1.0
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
 
@@ -82,6 +82,7 @@ Public Class Form2
         End If
         Exit Sub
 Leave3:
+        a.Close()
         t = MsgBox(message, MsgBoxStyle.OkOnly, title)
 
 
@@ -90,7 +91,7 @@ Leave3:
     Private Sub CloseShutter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseShutter.Click
         Start = DateAndTime.Timer
         Finish = Start + 1.0
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
         'CLOSE PHEUMATIC SHUTTER
@@ -98,7 +99,7 @@ Leave3:
 
         Start = DateAndTime.Timer
         Finish = Start + 1.0
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
         'CLOSE PINHOLE SHUTTER
@@ -106,7 +107,7 @@ Leave3:
 
         Start = DateAndTime.Timer
         Finish = Start + 1.0
-        Do While DateAndTime.Timer < Finish
+        Do While (DateAndTime.Timer - Start + 86400) Mod 86400 < Finish - Start
         Loop
         Application.DoEvents()
 

@@ -3,7 +3,7 @@ Public Class LoginForm1
     Dim ReferenceAngle
 
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
-        Dim TimeNow As Integer, TimeLater As Integer
+        Dim TimeNow As Double, TimeLater As Double
 
         ' The angle file is read on every OK click, even before the credentials are checked; if
         ' the file is missing, FileOpen throws.
@@ -17,11 +17,11 @@ Public Class LoginForm1
 
             Form1.Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked
 
-            ' Timer counts seconds since midnight, and storing it in an Integer rounds it, so this
-            ' wait lasts roughly half a second to one and a half.
+            ' Timer counts seconds since midnight, so the wait takes the time since TimeNow modulo
+            ' a day and ends across midnight too.
             TimeNow = Microsoft.VisualBasic.Timer
             TimeLater = TimeNow + 1
-            Do While Microsoft.VisualBasic.Timer < TimeLater
+            Do While (Microsoft.VisualBasic.Timer - TimeNow + 86400) Mod 86400 < TimeLater - TimeNow
             Loop
 
             Application.DoEvents()
@@ -36,11 +36,11 @@ Public Class LoginForm1
     End Sub
 
     Private Sub Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel.Click
-        Dim TimeNow As Integer, TimeLater As Integer
+        Dim TimeNow As Double, TimeLater As Double
 
         TimeNow = Microsoft.VisualBasic.Timer
         TimeLater = TimeNow + 1
-        Do While Microsoft.VisualBasic.Timer < TimeLater
+        Do While (Microsoft.VisualBasic.Timer - TimeNow + 86400) Mod 86400 < TimeLater - TimeNow
         Loop
 
         Application.DoEvents()

@@ -80,8 +80,10 @@ Partial Public Class Form1
     Private dplaces As Integer
     Private pulsewidth As Integer
     Private pulsedelay As Integer
-    Private Start As Integer
-    Private Finish As Integer
+    ' Timer counts seconds since midnight, so a wait takes the time since Start modulo a day
+    ' and ends across midnight too.
+    Private Start As Double
+    Private Finish As Double
     Private Title As String = "CalroVan Pakistan"
     Private scanmode As String
     ''' <summary>

@@ -36,6 +36,12 @@ Public Class TextStream
         Return line
     End Function
 
+    Public ReadOnly Property AtEndOfStream As Boolean
+        Get
+            Return reader.EndOfStream
+        End Get
+    End Property
+
     Public Sub WriteLine(ByVal Text As String)
         writer.WriteLine(Text)
     End Sub

@@ -20,6 +20,8 @@ Public Class JobTests
                 Assert.Equal("1000", main.inputBox5.Text)
                 Assert.Equal("Sample", main.inputBox9.Text)
                 Assert.Equal("10", main.outputBox1.Text)
+                ' Bragg's law at the 10 units shown as 11.36 degrees: 1.5406 / (2 sin 5.678 degrees).
+                Assert.Equal("7.7854", main.outputBox2.Text)
                 Assert.Equal("X-ray Diffraction Laboratory", main.LTitle1.Text)
                 Assert.StartsWith("1    ", main.opb_alert.Items(0))
                 CloseForms()
@@ -144,6 +146,11 @@ Public Class JobTests
                 Assert.Equal("Powder Lab", ReadFile("c:\xrd\m_page_Hd.txt").TrimEnd())
                 CloseForms()
                 Assert.Equal("Powder Lab", Start().LTitle1.Text)
+                CloseForms()
+                WriteFile("c:\xrd\m_page_Hd.txt", "")
+                main = Start()
+                Assert.Equal("", main.LTitle1.Text)
+                Assert.Equal(".", main.Title1.Text)
             End Sub)
     End Sub
 

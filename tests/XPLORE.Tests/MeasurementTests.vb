@@ -46,6 +46,20 @@ Public Class MeasurementTests
                 Assert.Equal("13.208", main.outputBox1.Text)
                 Assert.Equal("15", main.outputBox1a.Text)
                 Assert.Equal("13.208", ReadFile("c:\xrd\xrd_angle.dat"))
+
+                ' A motor of 400 steps a circle: the 200 pulses back are half a unit.
+                CloseForms()
+                WriteFile("c:\windows\system\sysd.con", String.Join(vbLf, {"1", "2", "4", "8", "16", "32", "64", "128", "400", "10", "10", "4"}))
+                WriteFile("c:\xrd\xrd_angle.dat", "14.09")
+                main = LogIn()
+                main.Measurement_AngleSetting.PerformClick()
+                main.inputBox2a.Text = "15"
+                main.buttonOK.PerformClick()
+                Using user As New User("Yes")
+                    Click(main.startProgram)
+                End Using
+                Assert.Equal("13.208", main.outputBox1.Text)
+                Assert.Equal("15", main.outputBox1a.Text)
             End Sub)
     End Sub
 
@@ -97,6 +111,14 @@ Public Class MeasurementTests
                 Assert.Equal(logbook(1).TrimEnd(), main.opb_alert.Items(main.opb_alert.Items.Count - 1))
                 Assert.Equal(main.outputBox1.Text, ReadFile("c:\xrd\xrd_angle.dat"))
                 Assert.NotNull(main.PictureBox1.Image)
+
+                ' Cancel in the file dialog ends the run after the slew back to the start angle.
+                main.buttonOK.PerformClick()
+                Using user As New User("Yes", "Cancel")
+                    Click(main.startProgram)
+                End Using
+                Assert.True(main.startProgram.Enabled And main.MenuStrip1.Enabled)
+                Assert.False(main.stopProgram.Enabled)
             End Sub)
     End Sub
 
@@ -119,6 +141,8 @@ Public Class MeasurementTests
                 End Using
                 main.inputBox2a.Text = "15.1"
                 main.buttonOK.PerformClick()
+                ' Midnight falls in the first counts.
+                SetClock(86400 - 10)
                 Using user As New User()
                     Click(main.startProgram)
                 End Using

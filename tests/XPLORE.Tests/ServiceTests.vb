@@ -51,6 +51,8 @@ Public Class ServiceTests
                 shutter.shuttersetting_Password.Text = "secret"
                 KeyDown(shutter.shuttersetting_Password, Keys.Enter)
                 Assert.True(shutter.OpenShutter.Visible And shutter.CloseShutter.Visible)
+                ' Opened two seconds before midnight.
+                SetClock(86398)
                 shutter.OpenShutter.PerformClick()
                 Assert.Equal({"Dev1/port0 2", "Dev1/port0 0"}, PortWrites())
                 shutter.CloseShutter.PerformClick()

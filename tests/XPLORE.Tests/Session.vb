@@ -43,10 +43,11 @@ Public Module Session
                          failure = ex
                      Finally
                          CloseForms()
+                         TimeZoneInfo.ClearCachedData()
                          done.Set()
                      End Try
                  End Sub)
-        done.Wait()
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("The program hangs.")
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
@@ -80,6 +81,16 @@ Public Module Session
         MyProject.Forms.LoginForm3.UsernameTextBox.Text = "operator"
         MyProject.Forms.LoginForm3.PasswordTextBox.Text = password
         MyProject.Forms.LoginForm3.OK.PerformClick()
+    End Sub
+
+    ' Sets the time of day, in seconds after midnight, for the rest of the test: the local time
+    ' zone becomes one whose offset from UTC puts the clock there. Mono's file dialog takes only
+    ' whole-minute offsets, so none may open after this.
+    Public Sub SetClock(ByVal secondsAfterMidnight As Double)
+        Dim zone = TimeZoneInfo.CreateCustomTimeZone("clock", TimeSpan.Zero, "clock", "clock")
+        GetType(TimeZoneInfo).GetField("_baseUtcOffset", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(zone, TimeSpan.FromSeconds(secondsAfterMidnight - DateTime.UtcNow.TimeOfDay.TotalSeconds))
+        Dim cache = GetType(TimeZoneInfo).GetField("s_cachedData", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        cache.GetType().GetField("_localTimeZone", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(cache, zone)
     End Sub
 
     ' A user's click, double-click or key on a control.
@@ -132,7 +143,9 @@ Public Class User
                 Messages.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
                 Press(dialog, NextAnswer())
             Else
-                Controls(dialog).OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = NextAnswer()
+                Dim answer = NextAnswer()
+                If answer = "Cancel" Then Press(dialog, answer) : Continue For
+                Controls(dialog).OfType(Of ComboBox)().First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = answer
                 Press(dialog, "Save")
             End If
         Next
