@@ -15,17 +15,22 @@ Public Class MeasurementTests
         Return File.ReadAllLines(dataFile).TakeWhile(Function(line) Not line.StartsWith("'")).Select(Function(line) line.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(field) CDbl(field)).ToArray()).ToArray()
     End Function
 
+    ' Angle Setting to a stop angle in degrees, confirmed and started as a user does.
+    Private Shared Sub SetAngle(ByVal main As Form1, ByVal stopAngle As String)
+        main.Measurement_AngleSetting.PerformClick()
+        main.inputBox2a.Text = stopAngle
+        main.buttonOK.PerformClick()
+        Using user As New User("Yes")
+            Click(main.startProgram)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AngleSettingSlewsBothWays()
         Session.Run(
             Sub()
                 Dim main = LogIn()
-                main.Measurement_AngleSetting.PerformClick()
-                main.inputBox2a.Text = "16"
-                main.buttonOK.PerformClick()
-                Using user As New User("Yes")
-                    Click(main.startProgram)
-                End Using
+                SetAngle(main, "16")
                 ' From 11.36 to 16 degrees: 409 steps of two motor pulses, clockwise.
                 Assert.Equal({"Dev1/port0 32", "Dev1/port0 2", "Dev1/port0 0"}, PortWrites().Take(3))
                 Assert.Equal(818, Pulses())
@@ -35,11 +40,7 @@ Public Class MeasurementTests
                 Assert.Equal("Angle setting is done !!! ", main.Caution1.Text)
 
                 Board.GetStringBuilder().Clear()
-                main.inputBox2a.Text = "15"
-                main.buttonOK.PerformClick()
-                Using user As New User("Yes")
-                    Click(main.startProgram)
-                End Using
+                SetAngle(main, "15")
                 ' Back to 15 degrees: counter-clockwise 188 steps past it, then 100 steps forward.
                 Assert.Equal({"Dev1/port0 64", "Dev1/port0 4", "Dev1/port0 0"}, PortWrites().Take(3))
                 Assert.Equal(576, Pulses())
@@ -52,12 +53,7 @@ Public Class MeasurementTests
                 WriteFile("c:\windows\system\sysd.con", String.Join(vbLf, {"1", "2", "4", "8", "16", "32", "64", "128", "400", "10", "10", "4"}))
                 WriteFile("c:\xrd\xrd_angle.dat", "14.09")
                 main = LogIn()
-                main.Measurement_AngleSetting.PerformClick()
-                main.inputBox2a.Text = "15"
-                main.buttonOK.PerformClick()
-                Using user As New User("Yes")
-                    Click(main.startProgram)
-                End Using
+                SetAngle(main, "15")
                 Assert.Equal("13.208", main.outputBox1.Text)
                 Assert.Equal("15", main.outputBox1a.Text)
             End Sub)
