@@ -13,12 +13,12 @@ Partial Public Class Form1
     ''' missing file stops the load at that point.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim Imaging1, Imaging2, Imaging3 As Single
-        Dim Imaging4, Imaging5 As Integer
-        Dim Imaging6 As Single
+        Dim savedStartAngle, savedStopAngle, savedStepSize As Single
+        Dim savedStepTime, savedIntensity As Integer
+        Dim savedWavelength As Single
         Dim dump As Object = Nothing
-        Dim Imaging7 As String = ""
-        Dim Imaging8 As String = ""
+        Dim savedClient As String = ""
+        Dim savedSample As String = ""
         MenuStrip1.Enabled = False
         LoginForm1.Visible = True
         startProgram.Enabled = True
@@ -31,38 +31,38 @@ Partial Public Class Form1
         ' Fields are read in this order: three Singles, two Integers, a Single, then two strings.
         ' The sixth field becomes lambda below.
         FileOpen(1, "c:\xrd\ipvx.dat", OpenMode.Input)
-        Input(1, Imaging1)
-        Input(1, Imaging2)
-        Input(1, Imaging3)
-        Input(1, Imaging4)
-        Input(1, Imaging5)
-        Input(1, Imaging6)
-        Input(1, Imaging7)
-        Input(1, Imaging8)
+        Input(1, savedStartAngle)
+        Input(1, savedStopAngle)
+        Input(1, savedStepSize)
+        Input(1, savedStepTime)
+        Input(1, savedIntensity)
+        Input(1, savedWavelength)
+        Input(1, savedClient)
+        Input(1, savedSample)
         FileClose(1)
         inputBox1a.Text = 15
         ' Relies on implicit string-to-number conversion, so a non-numeric box text throws here.
-        inputBox1.Text = Math.Round(inputBox1a.Text * angle_n327, 3)
-        inputBox2a.Text = Imaging2
-        inputBox2.Text = Math.Round(inputBox2a.Text * angle_n327, 3)
-        inputBox3.Text = Imaging3
-        inputBox4.Text = Imaging4
-        inputBox5.Text = Imaging5
-        inputBox6.Text = Imaging6
-        inputBox8.Text = Imaging7
-        inputBox9.Text = Imaging8
+        inputBox1.Text = Math.Round(inputBox1a.Text * unitsPerDegree, 3)
+        inputBox2a.Text = savedStopAngle
+        inputBox2.Text = Math.Round(inputBox2a.Text * unitsPerDegree, 3)
+        inputBox3.Text = savedStepSize
+        inputBox4.Text = savedStepTime
+        inputBox5.Text = savedIntensity
+        inputBox6.Text = savedWavelength
+        inputBox8.Text = savedClient
+        inputBox9.Text = savedSample
         FileOpen(1, "c:\xrd\xrd_angle.dat", OpenMode.Input)
         Input(1, ReferenceAngle)
         FileClose(1)
-        lambda = Imaging6
+        lambda = savedWavelength
         outputBox1.Text = ReferenceAngle
-        outputBox1a.Text = Math.Round(outputBox1.Text * angle_n360, 2)
+        outputBox1a.Text = Math.Round(outputBox1.Text * degreesPerUnit, 2)
         ' Half of the value shown in outputBox1a.
         OutPutBox11.Text = outputBox1a.Text / 2
         ' Bragg's law, d = lambda / (2 sin theta). ReferenceAngle holds 2 theta in motor units,
-        ' angle_n360 turns it into degrees and radian converts degrees to radians. Example: lambda
-        ' 1.5406 and 2 theta 30 give theta 15, sin 0.2588, d about 2.9762.
-        outputBox2.Text = Math.Round((lambda / 2) / Math.Sin((ReferenceAngle * angle_n360 / 2) / radian), 4)
+        ' degreesPerUnit turns it into degrees and radian converts degrees to radians. Example:
+        ' lambda 1.5406 and 2 theta 30 give theta 15, sin 0.2588, d about 2.9762.
+        outputBox2.Text = Math.Round((lambda / 2) / Math.Sin((ReferenceAngle * degreesPerUnit / 2) / radian), 4)
         Dim fs As Scripting.FileSystemObject
         Dim MyFile
         fs = CreateObject("Scripting.FileSystemObject")
@@ -243,7 +243,7 @@ Partial Public Class Form1
         Measurement_AngleSetting.Checked = False
     End Sub
     Private Sub Shutdown_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Shutdown.Click
-        Shudown1_Sub()
+        ConfirmShutdown()
     End Sub
     Private Sub SaveTitleAs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveTitleAs.Click
         Dim fs
@@ -299,7 +299,7 @@ Partial Public Class Form1
         Loop
         Application.DoEvents()
         MsgBox("Changes have been reverted successfully.", MsgBoxStyle.Critical, Title)
-        Shudown2_Sub()
+        ShutdownAfterReset()
     End Sub
     Private Sub Me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
     End Sub
@@ -372,8 +372,8 @@ Partial Public Class Form1
         buttonOK.Visible = False
         ' Recomputes the displayed angles from the "a" boxes when editing is confirmed. A
         ' non-numeric entry throws here.
-        inputBox1.Text = Math.Round(inputBox1a.Text * angle_n327, 3)
-        inputBox2.Text = Math.Round(inputBox2a.Text * angle_n327, 3)
+        inputBox1.Text = Math.Round(inputBox1a.Text * unitsPerDegree, 3)
+        inputBox2.Text = Math.Round(inputBox2a.Text * unitsPerDegree, 3)
     End Sub
     Private Sub inputLabel7_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
     End Sub
@@ -407,7 +407,7 @@ Partial Public Class Form1
         LoginForm3.Show()
         LoginForm3.TopMost = True
     End Sub
-    Sub Shudown1_Sub()
+    Sub ConfirmShutdown()
         ' The DAQmx task and channel on Dev1/port0 are created before the question, and disposed
         ' whichever the answer.
         Dim MyTask As New NationalInstruments.DAQmx.Task()
@@ -425,21 +425,21 @@ Partial Public Class Form1
             Form2.Dispose()    ' To close settings Panel ..
             LoginForm1.Dispose() ' To close Password input window
             LoginForm2.Dispose() ' To close password input window for change password option
-            Dim gaugaup1 As Object
-            Dim fincount1 As Object
+            Dim waitStart As Object
+            Dim waitFinish As Object
             ' 50 passes of two 0.05 s waits make about five seconds of the text blinking between
             ' dark blue and yellow before the form closes.
             For count As Integer = 1 To 50
-                gaugaup1 = DateAndTime.Timer
-                fincount1 = gaugaup1 + 0.05
-                Do While (DateAndTime.Timer - gaugaup1 + 86400) Mod 86400 < fincount1 - gaugaup1
+                waitStart = DateAndTime.Timer
+                waitFinish = waitStart + 0.05
+                Do While (DateAndTime.Timer - waitStart + 86400) Mod 86400 < waitFinish - waitStart
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.DarkBlue
                 Caution1.Text = "Shutting down, Please wait !!! "
-                gaugaup1 = DateAndTime.Timer
-                fincount1 = gaugaup1 + 0.05
-                Do While (DateAndTime.Timer - gaugaup1 + 86400) Mod 86400 < fincount1 - gaugaup1
+                waitStart = DateAndTime.Timer
+                waitFinish = waitStart + 0.05
+                Do While (DateAndTime.Timer - waitStart + 86400) Mod 86400 < waitFinish - waitStart
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.Yellow
@@ -450,33 +450,33 @@ Partial Public Class Form1
             MyTask.Dispose()
         End If
     End Sub
-    Sub Shudown2_Sub()
+    Sub ShutdownAfterReset()
         Dim MyTask As New NationalInstruments.DAQmx.Task()
         Dim MyWriter As New DAQmx.DigitalSingleChannelWriter(MyTask.Stream)
         MyTask.DOChannels.CreateChannel("Dev1/port0", "port0", ChannelLineGrouping.OneChannelForAllLines)
-        Dim message, my_style, MyValue10 As String
+        Dim message, my_style, MyValue As String
         ' 16 is vbCritical with only an OK button, so vbOK is the only possible answer.
         my_style = 16
         message = "Now program will be shutdown. Please restart " & Chr(34) & "data acquisition" & Chr(34) & " if another measurement is desired.  "
-        MyValue10 = MsgBox(message, my_style, Title)
-        If MyValue10 = vbOK Then
+        MyValue = MsgBox(message, my_style, Title)
+        If MyValue = vbOK Then
             MyTask.Dispose()
             Form2.Dispose()    ' To close settings Panel ..
             LoginForm1.Dispose() ' To close Password input window
             LoginForm2.Dispose() ' To close password input window for change password option
-            Dim gaugaup As Object
-            Dim fincount As Object
+            Dim waitStart As Object
+            Dim waitFinish As Object
             For count As Integer = 1 To 50
-                gaugaup = DateAndTime.Timer
-                fincount = gaugaup + 0.05
-                Do While (DateAndTime.Timer - gaugaup + 86400) Mod 86400 < fincount - gaugaup
+                waitStart = DateAndTime.Timer
+                waitFinish = waitStart + 0.05
+                Do While (DateAndTime.Timer - waitStart + 86400) Mod 86400 < waitFinish - waitStart
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.DarkBlue
                 Caution1.Text = "Shutting down, Please wait !!! "
-                gaugaup = DateAndTime.Timer
-                fincount = gaugaup + 0.05
-                Do While (DateAndTime.Timer - gaugaup + 86400) Mod 86400 < fincount - gaugaup
+                waitStart = DateAndTime.Timer
+                waitFinish = waitStart + 0.05
+                Do While (DateAndTime.Timer - waitStart + 86400) Mod 86400 < waitFinish - waitStart
                 Loop
                 Application.DoEvents()
                 Caution1.ForeColor = Color.Yellow
@@ -486,7 +486,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub stopProgram_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stopProgram.Click
+    Private Sub stopProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stopProgram.Click
         ' Only sets the flag. Nothing is stopped directly here.
         EmergencyStop = True
     End Sub

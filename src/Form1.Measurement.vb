@@ -14,7 +14,7 @@ Partial Public Class Form1
         Dim dir As Integer  ' Direction +1 or -1
         ' Angle moved per motor pulse in outputBox1 units. "/" always divides in floating point,
         ' so stepspercircle = 400 gives 0.0025.
-        Dim op8 As Single = 1 / stepspercircle
+        Dim anglePerPulse As Single = 1 / stepspercircle
 
         Dim myDigitalTask As New Task()
         Dim myDigitalDataWriter As New DigitalSingleChannelWriter(myDigitalTask.Stream)
@@ -32,7 +32,7 @@ Partial Public Class Form1
         FileClose(1)
 
         Dim Msg, Response
-        Dim Style, MyString As String
+        Dim Style, promptStyle As String
         Dim ii, jj, kk, mm, bb As Integer
         Dim msg2, Msg4, Style4 As String
         Dim MyTime As Double
@@ -45,14 +45,14 @@ Partial Public Class Form1
         Dim AngleScan As Double
         Dim Bgcount1 As Double
         Dim Angle_range As Double
-        Dim steps, flashtime, X, azimuth As Integer
+        Dim steps, x1, y1, x2, y2 As Integer
         Dim totalpoints, TotalMeasureTime As Integer
-        Dim dummyoutputBox1a, dummyINputBox5a, dummy1 As Single
+        Dim angleScale, intensityScale, pointAngle As Single
         Dim newStartAngle, newEndAngle As Single
 
         Msg = "Please select Measurement Mode...  " '  Set up message
         ' 0 passed as the button style shows a single OK button.
-        MyString = 0
+        promptStyle = 0
         Style = vbYesNo + vbCritical + vbDefaultButton2 ' Define buttons.
 
         ' The empty branches let the four modes run the checks below, and the prompt appears
@@ -64,7 +64,7 @@ Partial Public Class Form1
         Else
             If ((Measurement_ManualDataAcquisition.CheckState = CheckState.Unchecked) And (Measurement_AngleSetting.CheckState = CheckState.Unchecked) _
                And (Measurement_AutomaticDataAcquisition.CheckState = CheckState.Unchecked) And (Measurement_DATOM.CheckState = CheckState.Unchecked)) Then
-                Response = MsgBox(Msg, MyString, Title) ' Get user response.
+                Response = MsgBox(Msg, promptStyle, Title) ' Get user response.
                 GoTo L100
             End If
         End If
@@ -78,12 +78,12 @@ Partial Public Class Form1
             MsgBox("Stop Angle value is low. Please set Stop Angle >= 15.0 degrees but =< 110.0 degrees.", vbCritical, Title)
             GoTo L100
         End If
-        StartAngle = CSng(inputBox1.Text * angle_n327) ' these global variables are used during the acquiring of data
-        EndAngle = CSng(inputBox2.Text * angle_n327)
+        StartAngle = CSng(inputBox1.Text * unitsPerDegree) ' these global variables are used during the acquiring of data
+        EndAngle = CSng(inputBox2.Text * unitsPerDegree)
         StepSize = CSng(inputBox3.Text)
         MyTime = CDbl(inputBox4.Text)
         If Measurement_AngleSetting.CheckState = CheckState.Checked Then
-            SlewRange = Math.Round((CDbl(inputBox2a.Text) - CDbl(outputBox1a.Text)) * angle_n327, 3)
+            SlewRange = Math.Round((CDbl(inputBox2a.Text) - CDbl(outputBox1a.Text)) * unitsPerDegree, 3)
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
             ' These Exit Sub calls come before startProgram is disabled, so no controls need
             ' restoring.
@@ -92,14 +92,14 @@ Partial Public Class Form1
         End If
 
         If Measurement_DATOM.CheckState = CheckState.Checked Then
-            SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * angle_n327, 3)
+            SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * unitsPerDegree, 3)
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
             If Angle_range = 0 Then myDigitalTask.Dispose() : Exit Sub
             Me.Caution1.Text = "Selected Mode:   DATOM " + vbCrLf + "DATOM is in progress, Please wait !!! "
         End If
 
         If Measurement_ManualDataAcquisition.CheckState = CheckState.Checked Then
-            SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * angle_n327, 3)
+            SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * unitsPerDegree, 3)
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
             ' Manual requires the goniometer to already be at the start angle, and Automatic
             ' requires it not to be, so the two modes never overlap.
@@ -113,7 +113,7 @@ Partial Public Class Form1
         End If
 
         If Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then
-            SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * angle_n327, 3)
+            SlewRange = Math.Round((CDbl(inputBox1a.Text) - CDbl(outputBox1a.Text)) * unitsPerDegree, 3)
             Angle_range = Math.Round(Math.Abs(SlewRange), 3)
             If Angle_range = 0 Then
                 MsgBox("Please select Manual Data Acquisition from Measurement menu", MsgBoxStyle.OkOnly, Title)
@@ -173,8 +173,8 @@ Partial Public Class Form1
                     If EmergencyStop = True Then Exit For
 
                     For ii = 1 To 2
-                        outputBox1.Text = CStr(Math.Round(ReferenceAngle + op8 * ii, dplaces))
-                        outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * angle_n360, 2))
+                        outputBox1.Text = CStr(Math.Round(ReferenceAngle + anglePerPulse * ii, dplaces))
+                        outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * degreesPerUnit, 2))
                         OutPutBox11.Text = CStr((Math.Round(CDbl(outputBox1a.Text) / 2, 4)))
                         Application.DoEvents()
 
@@ -245,8 +245,8 @@ Partial Public Class Form1
                     If EmergencyStop = True Then Exit For
 
                     For ii = 1 To 2
-                        outputBox1.Text = CStr(Math.Round(ReferenceAngle - op8 * ii, dplaces))
-                        outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * angle_n360, 2))
+                        outputBox1.Text = CStr(Math.Round(ReferenceAngle - anglePerPulse * ii, dplaces))
+                        outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * degreesPerUnit, 2))
                         OutPutBox11.Text = CStr((Math.Round(CDbl(outputBox1a.Text) / 2, 4)))
                         Application.DoEvents()
 
@@ -303,18 +303,18 @@ Partial Public Class Form1
                 Loop
                 Application.DoEvents() ' Yield to other processes.
 
-                ' The display restarts 200 pulses (200 * op8) below the target text and advances
-                ' 200 * op8 over the next 100 iterations.
-                If Measurement_AngleSetting.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox2.Text) - 200 * op8)
-                If Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 200 * op8)
-                If Measurement_DATOM.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 200 * op8)
+                ' The display restarts 200 pulses (200 * anglePerPulse) below the target text and
+                ' advances 200 * anglePerPulse over the next 100 iterations.
+                If Measurement_AngleSetting.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox2.Text) - 200 * anglePerPulse)
+                If Measurement_AutomaticDataAcquisition.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 200 * anglePerPulse)
+                If Measurement_DATOM.CheckState = CheckState.Checked Then ReferenceAngle = CSng(CDbl(inputBox1.Text) - 200 * anglePerPulse)
 
                 For kk = 1 To 100
                     If EmergencyStop = True Then Exit For
 
                     For ii = 1 To 2
-                        outputBox1.Text = CStr(Math.Round(ReferenceAngle + op8 * ii, dplaces))
-                        outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * angle_n360, 2))
+                        outputBox1.Text = CStr(Math.Round(ReferenceAngle + anglePerPulse * ii, dplaces))
+                        outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * degreesPerUnit, 2))
                         OutPutBox11.Text = CStr((Math.Round(CDbl(outputBox1a.Text) / 2, 4)))
                         Application.DoEvents()
 
@@ -456,17 +456,17 @@ L12:
 
         ' There are 11 labels per axis, at indices 1 to 11. Example: an angle range of 20 to 80
         ' gives 6 per division.
-        dummyoutputBox1a = CSng((CDbl(inputBox2a.Text) - CDbl(inputBox1a.Text)) / 10) ' Angle a/div for  horzontal grid for second frame
-        dummyINputBox5a = CSng(CDbl(inputBox5.Text) / 10) ' Intensity counts/sec a/div for  vertical grid for second frame
+        angleScale = CSng((CDbl(inputBox2a.Text) - CDbl(inputBox1a.Text)) / 10) ' Angle a/div for  horzontal grid for second frame
+        intensityScale = CSng(CDbl(inputBox5.Text) / 10) ' Intensity counts/sec a/div for  vertical grid for second frame
 
         For i As Integer = 0 To 10
-            xbScale(i + 1).Text = CStr(CDbl(inputBox1a.Text) + (dummyoutputBox1a * i))
-            xtscale(i + 1).Text = CStr(CDbl(inputBox1a.Text) + (dummyoutputBox1a * i))
+            xbScale(i + 1).Text = CStr(CDbl(inputBox1a.Text) + (angleScale * i))
+            xtscale(i + 1).Text = CStr(CDbl(inputBox1a.Text) + (angleScale * i))
         Next i
 
         For i As Integer = 0 To 10
-            ylScale(i + 1).Text = CStr(dummyINputBox5a * i)
-            yrScale(i + 1).Text = CStr(dummyINputBox5a * i)
+            ylScale(i + 1).Text = CStr(intensityScale * i)
+            yrScale(i + 1).Text = CStr(intensityScale * i)
         Next i
         Start = Timer ' Set start time.
         Finish = Start + 1 ' Set end time.
@@ -523,8 +523,8 @@ L12:
 
         Dim g As Graphics = Graphics.FromImage(b1)
         ' Example: a 60-degree range on a 600-pixel-wide box gives 0.1 degrees per pixel.
-        dummyoutputBox1a = CSng((CDbl(inputBox2a.Text) - CDbl(inputBox1a.Text)) / PictureBox1.Width) ' Angle a/pixel for PictureBox
-        dummyINputBox5a = CSng(CDbl(inputBox5.Text) / PictureBox1.Height)  ' Intensity counts/sec a/pixel for PictureBox
+        angleScale = CSng((CDbl(inputBox2a.Text) - CDbl(inputBox1a.Text)) / PictureBox1.Width) ' Angle a/pixel for PictureBox
+        intensityScale = CSng(CDbl(inputBox5.Text) / PictureBox1.Height)  ' Intensity counts/sec a/pixel for PictureBox
 
         caution_off.Visible = False
         xBulbOff.Visible = False
@@ -557,9 +557,9 @@ L12:
             Application.DoEvents() ' Yield to other processes.
 
             ' Bragg's law, d = λ / (2 sin θ), with inputBox6 as λ and half the angle, in degrees
-            ' by angle_n360, as θ. Math.Sin takes radians, so radian must hold degrees per radian.
-            ' Example: λ = 1.5406 at 30 degrees gives 2.9762.
-            outputBox2.Text = CStr(Math.Round(CDbl(inputBox6.Text) / 2 / Math.Sin((StartAngle + StepSize * kk) * angle_n360 / 2 / radian), 4))
+            ' by degreesPerUnit, as θ. Math.Sin takes radians, so radian must hold degrees per
+            ' radian. Example: λ = 1.5406 at 30 degrees gives 2.9762.
+            outputBox2.Text = CStr(Math.Round(CDbl(inputBox6.Text) / 2 / Math.Sin((StartAngle + StepSize * kk) * degreesPerUnit / 2 / radian), 4))
 
 
             ' Integral mode stores the raw count, and other modes store counts per second. The
@@ -579,15 +579,15 @@ L12:
             ' Comma-separated Print items fall into fixed print zones, and vbCrLf ends the row.
             Print(2, outputBox1a.Text, outputBox3.Text, vbCrLf)
 
-            dummy1 = CSng(outputBox1a.Text)
+            pointAngle = CSng(outputBox1a.Text)
             ' Pixel column = (angle - start) / angle per pixel. Example: 25 with start 20 at 0.1
             ' per pixel gives 50.
-            Azimuth = CInt(dummy1 / dummyoutputBox1a - (CDbl(inputBox1a.Text) / dummyoutputBox1a))
-            Flashtime = CInt(ArrayData(kk - 1) / dummyINputBox5a)
-            steps = CInt((dummy1 + StepSize) / dummyoutputBox1a - (CDbl(inputBox1a.Text) / dummyoutputBox1a))
-            X = CInt(ArrayData(kk) / dummyINputBox5a)
+            x1 = CInt(pointAngle / angleScale - (CDbl(inputBox1a.Text) / angleScale))
+            y1 = CInt(ArrayData(kk - 1) / intensityScale)
+            x2 = CInt((pointAngle + StepSize) / angleScale - (CDbl(inputBox1a.Text) / angleScale))
+            y2 = CInt(ArrayData(kk) / intensityScale)
             ' Bitmap y grows downward, so intensities are subtracted from the height.
-            g.DrawLine(pen1, Azimuth, (PictureBox1.Height - Flashtime), steps, (PictureBox1.Height - X))
+            g.DrawLine(pen1, x1, (PictureBox1.Height - y1), x2, (PictureBox1.Height - y2))
             Me.PictureBox1.Image = b1
 
 
@@ -596,8 +596,8 @@ L12:
 
             For tm = 1 To Math.Round(stepspercircle * StepSize, 0)
                 If EmergencyStop = True Then GoTo L15
-                outputBox1.Text = CStr(Math.Round(ReferenceAngle + op8 * tm * kk, dplaces))
-                outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * angle_n360, 2))
+                outputBox1.Text = CStr(Math.Round(ReferenceAngle + anglePerPulse * tm * kk, dplaces))
+                outputBox1a.Text = CStr(Math.Round(CDbl(outputBox1.Text) * degreesPerUnit, 2))
                 OutPutBox11.Text = CStr((Math.Round(CDbl(outputBox1a.Text) / 2, 4)))
                 Application.DoEvents()
 

@@ -96,8 +96,8 @@ Partial Public Class Form1
     Private data_file As String
     Private all_lines() As String
     Private srn As Integer
-    Private angle_n360 As Double = 1.135646687697161
-    Private angle_n327 As Double = 0.8805555555555555
+    Private degreesPerUnit As Double = 1.135646687697161
+    Private unitsPerDegree As Double = 0.8805555555555555
 
     ''' <summary>
     ''' This Task resolves to the NationalInstruments.DAQmx type, because System.Threading.Tasks is

@@ -14,7 +14,7 @@ Public Class Form2
     Public pincode9 As Integer
     Private digitalWriteTask As New NationalInstruments.DAQmx.Task()
     ''' <summary>
-    ''' The writer is bound to the task's stream here, but the channel is only added in Form3_Load.
+    ''' The writer is bound to the task's stream here, but the channel is only added in Form2_Load.
     ''' Writes therefore need the form to have loaded first.
     ''' </summary>
     Private writer As New DigitalSingleChannelWriter(digitalWriteTask.Stream)
@@ -128,7 +128,7 @@ Leave3:
 
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         digitalWriteTask.DOChannels.CreateChannel("Dev1/port0", "port0", ChannelLineGrouping.OneChannelForAllLines)
         Dim a
         Dim fs As Scripting.FileSystemObject
