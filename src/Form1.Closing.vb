@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' closes the form must get past this handler.
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        MsgBox("Please make use of the following procedure closing the window form." & Chr(13) & Chr(10) & "File -> Shutdown", , Title)
+        MsgBox("Please make use of the following procedure closing the window form." & vbCrLf & "File -> Shutdown", , Title)
         ' Cancelled unconditionally, so the window stays open and the message reappears on each
         ' attempt.
         e.Cancel = True

@@ -248,7 +248,6 @@ Partial Public Class Form1
     Private Sub SaveTitleAs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveTitleAs.Click
         Dim fs
         Dim MyFile
-        Dim MyResponse
         Dim promptstyle As String
         Dim message As String = " New default 'Title' successfully saved !!! "
         promptstyle = vbOKOnly ' Defines buttons to be displayed
@@ -257,7 +256,7 @@ Partial Public Class Form1
         MyFile = fs.OpenTextFile("c:\xrd\m_page_Hd.txt", 2, True)
         MyFile.WriteLine(Title1.Text)
         MyFile.Close()
-        MyResponse = MsgBox(message, promptstyle, Title)
+        MsgBox(message, promptstyle, Title)
         LTitle1.Text = Title1.Text
         LTitle1.BringToFront()
     End Sub
@@ -346,7 +345,6 @@ Partial Public Class Form1
         MoToolStripMenuItem.CheckState = CheckState.Checked
     End Sub
     Private Sub PictureBox3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim lbl_text As String = Title
         Dim newFont As New Font(New FontFamily("Microsoft Sans Serif"), 7, FontStyle.Regular, GraphicsUnit.Point)
         Dim ptFont As New PointF(2, 2)
 
@@ -354,7 +352,7 @@ Partial Public Class Form1
         Dim StrFormat As New StringFormat
         ' Draws the text top to bottom, starting 2 points from the corner.
         StrFormat.FormatFlags = StringFormatFlags.DirectionVertical
-        e.Graphics.DrawString(lbl_text, newFont, sb, ptFont, StrFormat)
+        e.Graphics.DrawString(Title, newFont, sb, ptFont, StrFormat)
         newFont.Dispose()
         sb.Dispose()
         StrFormat.Dispose()
@@ -414,8 +412,7 @@ Partial Public Class Form1
         Dim MyWriter As New DAQmx.DigitalSingleChannelWriter(MyTask.Stream)
         MyTask.DOChannels.CreateChannel("Dev1/port0", "port0", ChannelLineGrouping.OneChannelForAllLines)
         Dim message, my_style, MyValue As String
-        ' 20 is vbCritical (16) plus vbYesNo (4).
-        my_style = 20
+        my_style = vbYesNo + vbCritical
         message = "Are you sure you want to close the program?  "
         MyValue = MsgBox(message, my_style, Title)
         If MyValue = vbYes Then
@@ -455,8 +452,8 @@ Partial Public Class Form1
         Dim MyWriter As New DAQmx.DigitalSingleChannelWriter(MyTask.Stream)
         MyTask.DOChannels.CreateChannel("Dev1/port0", "port0", ChannelLineGrouping.OneChannelForAllLines)
         Dim message, my_style, MyValue As String
-        ' 16 is vbCritical with only an OK button, so vbOK is the only possible answer.
-        my_style = 16
+        ' vbCritical alone shows only an OK button, so vbOK is the only possible answer.
+        my_style = vbCritical
         message = "Now program will be shutdown. Please restart " & Chr(34) & "data acquisition" & Chr(34) & " if another measurement is desired.  "
         MyValue = MsgBox(message, my_style, Title)
         If MyValue = vbOK Then

@@ -31,7 +31,7 @@ Partial Public Class Form1
         Input(1, ReferenceAngle)
         FileClose(1)
 
-        Dim Msg, Response
+        Dim Msg
         Dim Style, promptStyle As String
         Dim ii, jj, kk, mm, bb As Integer
         Dim msg2, Msg4, Style4 As String
@@ -51,8 +51,7 @@ Partial Public Class Form1
         Dim newStartAngle, newEndAngle As Single
 
         Msg = "Please select Measurement Mode...  " '  Set up message
-        ' 0 passed as the button style shows a single OK button.
-        promptStyle = 0
+        promptStyle = vbOKOnly
         Style = vbYesNo + vbCritical + vbDefaultButton2 ' Define buttons.
 
         ' The empty branches let the four modes run the checks below, and the prompt appears
@@ -64,7 +63,7 @@ Partial Public Class Form1
         Else
             If ((Measurement_ManualDataAcquisition.CheckState = CheckState.Unchecked) And (Measurement_AngleSetting.CheckState = CheckState.Unchecked) _
                And (Measurement_AutomaticDataAcquisition.CheckState = CheckState.Unchecked) And (Measurement_DATOM.CheckState = CheckState.Unchecked)) Then
-                Response = MsgBox(Msg, promptStyle, Title) ' Get user response.
+                MsgBox(Msg, promptStyle, Title)
                 GoTo L100
             End If
         End If
@@ -398,7 +397,7 @@ L12:
         myTask = New Task()
 
         ' set up counter
-        myTask.CIChannels.CreateCountEdgesChannel("Dev1/ctr0", "Count Edges", edgeType, Convert.ToInt32("0"), countDirection)
+        myTask.CIChannels.CreateCountEdgesChannel("Dev1/ctr0", "Count Edges", edgeType, 0, countDirection)
         myCICounterReader = New CounterReader(myTask.Stream)
 
         ' The scan starts from the current position, not from the typed start angle.
@@ -499,7 +498,7 @@ L12:
         Bgcount1 = inputBox5.Text
 
         Angle_range = ScanRange / StepSize
-        Ymax = CInt(0)
+        Ymax = 0
         PictureBox1.Refresh()
 
         If Measurement_AngleSetting.CheckState = CheckState.Checked Then

@@ -57,7 +57,6 @@ Public Class Form2
         Dim a, fs
         Dim message As String = "Error!!!  Invalid password..."
         Dim mypassword As String
-        Dim t As String
         Dim title As String = "LabVendor Systems"
 
         ' Create is True, so a missing password file is made empty.
@@ -83,7 +82,7 @@ Public Class Form2
         Exit Sub
 Leave3:
         a.Close()
-        t = MsgBox(message, MsgBoxStyle.OkOnly, title)
+        MsgBox(message, MsgBoxStyle.OkOnly, title)
 
 
     End Sub
