@@ -1,6 +1,6 @@
 Imports System.IO
 
-' One test a measurement job, started from Form1's Start label as a user starts it; the stand-in
+' The measurement modes, each started from Form1's Start label as a user starts it; the stand-in
 ' board records the motor pulses and counts a steady 500 pulses a second.
 Public Class MeasurementTests
 

@@ -1,4 +1,4 @@
-' One test a job of the service items that Tools > Alignment unlocks.
+' The service items that Tools > Alignment unlocks.
 Public Class ServiceTests
 
     <Fact>

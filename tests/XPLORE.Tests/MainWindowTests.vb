@@ -1,7 +1,7 @@
 Imports System.IO
 
-' One test a job of Form1's menus, boxes and logbook, through the program's own forms.
-Public Class JobTests
+' Form1's menus, boxes and logbook, used through the program's own forms.
+Public Class MainWindowTests
 
     <Fact>
     Public Sub StartAndLogIn()
